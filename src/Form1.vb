@@ -95,6 +95,7 @@ Public Class Form1
 
             If txtLatitude.Text = String.Empty Or txtLongitude.Text = String.Empty Then
                 MessageBox.Show("Forneça os valores para a latitude e a longitude.", "Dados inválidos")
+                Exit Sub
             End If
             Try
                 Dim latitude As String = String.Empty

@@ -26,17 +26,32 @@ Public Class Form1Tests
         Assert.Equal("http://maps.google.com/maps?q=-23.5629%2C-46.6544", UrlNavegada("btnMapaCoordenadas"))
     End Sub
 
+    <Fact>
+    Public Sub MapaCoordenadasSemLongitudeSoAvisa()
+        Assert.Equal("Dados inválidos", UrlNavegada("btnMapaCoordenadas", ("txtLongitude", "")))
+    End Sub
+
+    ''' <summary>
+    ''' Returns, joined by spaces, the caption of each message box that the click shows (a timer
+    ''' closes it) and each URL that it navigates to.
+    ''' </summary>
     Private Shared Function UrlNavegada(botao As String, ParamArray campos() As (Nome As String, Texto As String)) As String
-        Using form As New Form1()
+        Using form As New Form1(), avisos As New Timer With {.Interval = 100, .Enabled = True}
             form.Show()
             Dim urls As New List(Of String)
+            AddHandler avisos.Tick, Sub()
+                                        For Each aviso As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                            urls.Add(aviso.Text)
+                                            aviso.Close()
+                                        Next
+                                    End Sub
             Dim webHost As FieldInfo = GetType(WebBrowserBase).GetField("webHost", BindingFlags.Instance Or BindingFlags.NonPublic)
             webHost.SetValue(form.Controls.Find("webb1", True)(0), New Navegador(webHost.FieldType, urls).GetTransparentProxy())
             For Each campo In campos
                 form.Controls.Find(campo.Nome, True)(0).Text = campo.Texto
             Next
             CType(form.Controls.Find(botao, True)(0), Button).PerformClick()
-            Return Assert.Single(urls)
+            Return String.Join(" ", urls)
         End Using
     End Function
 
