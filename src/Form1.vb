@@ -29,7 +29,7 @@ Public Class Form1
                 ' Caso exista uma Rua
                 If txtRua.Text <> String.Empty Then
                     ' Substitui os " " por "+" deixar o texto da URL válido
-                    rua = (txtRua.Text.Replace(" ", "+"))
+                    rua = txtRua.Text.Replace(" ", "+")
 
                     ' cria uma url
                     sb.Append(rua + ",+")
@@ -38,7 +38,7 @@ Public Class Form1
                 ' Caso exista uma Cidade
                 If txtCidade.Text <> String.Empty Then
                     ' Substitui os " " por "+" deixar o texto da URL válido
-                    cidade = (txtCidade.Text.Replace(" ", "+"))
+                    cidade = txtCidade.Text.Replace(" ", "+")
 
                     ' cria uma url
                     sb.Append(cidade + ",+")
@@ -47,7 +47,7 @@ Public Class Form1
                 ' Caso exista um Estado
                 If txtEstado.Text <> String.Empty Then
                     ' Substitui os " " por "+" deixar o texto da URL válido
-                    estado = (txtEstado.Text.Replace(" ", "+"))
+                    estado = txtEstado.Text.Replace(" ", "+")
 
                     ' cria uma url
                     sb.Append(estado + ",+")
@@ -57,7 +57,7 @@ Public Class Form1
                 If txtCep.Text <> String.Empty Then
                     ' The postal code gets no space replacement and no trailing separator, so it
                     ' must stay the last part appended.
-                    cep = txtCep.Text.ToString()
+                    cep = txtCep.Text
 
                     ' cria uma url
                     sb.Append(cep)
@@ -70,7 +70,7 @@ Public Class Form1
             Catch ex As Exception
                 ' Any exception from building the URL or navigating is shown to the user, so it
                 ' does not escape the click handler.
-                MessageBox.Show(ex.Message.ToString, "Não foi possível obter o Mapa")
+                MessageBox.Show(ex.Message, "Não foi possível obter o Mapa")
             End Try
         Else
             ' navegador incompativel
@@ -119,11 +119,10 @@ Public Class Form1
                     sb.Append(longitude)
                 End If
 
-                Dim url As String = sb.ToString()
                 ' abre o Google Maps no controle de navegacao web
-                webb1.Navigate(url)
+                webb1.Navigate(sb.ToString)
             Catch ex As Exception
-                MessageBox.Show(ex.Message.ToString, "Error")
+                MessageBox.Show(ex.Message, "Error")
             End Try
         Else
             ' navegador incompativel
