@@ -35,8 +35,8 @@ Partial Class Form1
         Me.txtLongitude = New System.Windows.Forms.TextBox()
         Me.txtLatitude = New System.Windows.Forms.TextBox()
         Me.webb1 = New System.Windows.Forms.WebBrowser()
-        Me.label1 = New System.Windows.Forms.Label()
-        Me.label2 = New System.Windows.Forms.Label()
+        Me.lblLongitude = New System.Windows.Forms.Label()
+        Me.lblLatitude = New System.Windows.Forms.Label()
         Me.splitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.btnMapaEndereco = New System.Windows.Forms.Button()
         CType(Me.splitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -169,29 +169,29 @@ Partial Class Form1
         Me.webb1.Size = New System.Drawing.Size(1012, 570)
         Me.webb1.TabIndex = 1
         '
-        'label1
+        'lblLongitude
         '
-        Me.label1.AutoSize = True
-        Me.label1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.label1.ForeColor = System.Drawing.Color.Yellow
-        Me.label1.Location = New System.Drawing.Point(523, 65)
-        Me.label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.label1.Name = "label1"
-        Me.label1.Size = New System.Drawing.Size(96, 21)
-        Me.label1.TabIndex = 10
-        Me.label1.Text = "Longitude :"
+        Me.lblLongitude.AutoSize = True
+        Me.lblLongitude.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLongitude.ForeColor = System.Drawing.Color.Yellow
+        Me.lblLongitude.Location = New System.Drawing.Point(523, 65)
+        Me.lblLongitude.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lblLongitude.Name = "lblLongitude"
+        Me.lblLongitude.Size = New System.Drawing.Size(96, 21)
+        Me.lblLongitude.TabIndex = 10
+        Me.lblLongitude.Text = "Longitude :"
         '
-        'label2
+        'lblLatitude
         '
-        Me.label2.AutoSize = True
-        Me.label2.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.label2.ForeColor = System.Drawing.Color.Yellow
-        Me.label2.Location = New System.Drawing.Point(525, 23)
-        Me.label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.label2.Name = "label2"
-        Me.label2.Size = New System.Drawing.Size(81, 21)
-        Me.label2.TabIndex = 9
-        Me.label2.Text = "Latitude :"
+        Me.lblLatitude.AutoSize = True
+        Me.lblLatitude.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLatitude.ForeColor = System.Drawing.Color.Yellow
+        Me.lblLatitude.Location = New System.Drawing.Point(525, 23)
+        Me.lblLatitude.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lblLatitude.Name = "lblLatitude"
+        Me.lblLatitude.Size = New System.Drawing.Size(81, 21)
+        Me.lblLatitude.TabIndex = 9
+        Me.lblLatitude.Text = "Latitude :"
         '
         'splitContainer1
         '
@@ -207,8 +207,8 @@ Partial Class Form1
         Me.splitContainer1.Panel1.Controls.Add(Me.btnMapaCoordenadas)
         Me.splitContainer1.Panel1.Controls.Add(Me.txtLongitude)
         Me.splitContainer1.Panel1.Controls.Add(Me.txtLatitude)
-        Me.splitContainer1.Panel1.Controls.Add(Me.label1)
-        Me.splitContainer1.Panel1.Controls.Add(Me.label2)
+        Me.splitContainer1.Panel1.Controls.Add(Me.lblLongitude)
+        Me.splitContainer1.Panel1.Controls.Add(Me.lblLatitude)
         Me.splitContainer1.Panel1.Controls.Add(Me.btnMapaEndereco)
         Me.splitContainer1.Panel1.Controls.Add(Me.txtCep)
         Me.splitContainer1.Panel1.Controls.Add(Me.txtEstado)
@@ -270,8 +270,8 @@ Partial Class Form1
     Private WithEvents txtLongitude As System.Windows.Forms.TextBox
     Private WithEvents txtLatitude As System.Windows.Forms.TextBox
     Private WithEvents webb1 As System.Windows.Forms.WebBrowser
-    Private WithEvents label1 As System.Windows.Forms.Label
-    Private WithEvents label2 As System.Windows.Forms.Label
+    Private WithEvents lblLongitude As System.Windows.Forms.Label
+    Private WithEvents lblLatitude As System.Windows.Forms.Label
     Private WithEvents splitContainer1 As System.Windows.Forms.SplitContainer
     Private WithEvents btnMapaEndereco As System.Windows.Forms.Button
 End Class
